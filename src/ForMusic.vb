@@ -6,11 +6,12 @@ Module ForMusic
     ''' Shared output handle used by every send; MidiOpen sets it and MidiClose releases it.
     ''' </summary>
     Public hmo As IntPtr
+    <StructLayout(LayoutKind.Sequential, CharSet:=CharSet.Auto)> _
     Public Structure MIDIOUTCAPS
         Public ManufacturerID As Short
         Public ProductID As Short
         Public DriverVersion As Integer
-        Public Label As String
+        <MarshalAs(UnmanagedType.ByValTStr, SizeConst:=32)> Public Label As String
         Public Technology As Short
         Public Voices As Short
         Public Notes As Short
@@ -29,7 +30,7 @@ Module ForMusic
     Public Declare Function midiOutShortMsg Lib "winmm.dll" Alias "midiOutShortMsg" (ByVal hmo As IntPtr, ByVal dwMsg As Integer) As Integer
 
     Public Function MidiOpen(ByVal DevID As Integer) As MIDIOUTCAPS
-        RetVal = midiOutGetDevCaps(DevID, Caps, 0)
+        RetVal = midiOutGetDevCaps(DevID, Caps, Marshal.SizeOf(Caps))
         ' On either failure a message box is shown and Caps is still returned, so the return value
         ' does not tell success from failure.
         If RetVal <> 0 Then MsgBox("Midi设备获取失败 " & RetVal.ToString) : Return Caps

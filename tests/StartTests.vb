@@ -7,6 +7,8 @@ Public Class StartTests
             Dim form = player.Form
             Assert.Same(Global.MoQu.My.MyProject.Forms.Form1, form)
             Assert.Equal(New String() {"midiOutOpen 0"}, player.Received())
+            Assert.Equal("Stand-in MIDI out", ForMusic.Caps.Label)
+            Assert.Equal(CShort(-1), ForMusic.Caps.ChannelMask)
             Assert.Equal("F1|钢琴", form.ComboBox1.Text)
             Assert.Equal("C", form.ComboBox2.Text)
             Assert.Equal(60, form.MNote)
