@@ -419,15 +419,15 @@ Public Class Form1
         NumK(6) = True
 
         MVolume = HScrollBar1.Value
-        UIset.MChannel = 0
+        UIset.MProgram = 0
         MNote = 60
         ccLine = 0
         KeyMe = 60
         pdBeep = False
         BeepNote = 7
-        ' MIDI program change on channel 0. MChannel is sent as the program byte and must stay
+        ' MIDI program change on channel 0. MProgram is sent as the program byte and must stay
         ' within 0 to 127.
-        ForMusic.midiOutShortMsg(ForMusic.hmo, (UIset.MChannel * &H100) + &HC0)
+        ForMusic.midiOutShortMsg(ForMusic.hmo, (UIset.MProgram * &H100) + &HC0)
         retval = ForMusic.MidiOpen(0)
 
     End Sub
@@ -468,8 +468,8 @@ Public Class Form1
 
         ' Selecting a family switches to its first voice. ComboBox3 adds the offset within the
         ' family.
-        UIset.MChannel = UIset.iYueQi(UIset.iYueQiNum)
-        ForMusic.midiOutShortMsg(ForMusic.hmo, (UIset.MChannel * &H100) + &HC0)
+        UIset.MProgram = UIset.iYueQi(UIset.iYueQiNum)
+        ForMusic.midiOutShortMsg(ForMusic.hmo, (UIset.MProgram * &H100) + &HC0)
         ' Moves focus off the list so that played keys do not also change its selection.
         Label1.Focus()
     End Sub
@@ -525,8 +525,8 @@ Public Class Form1
 
     Private Sub ComboBox3_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox3.SelectedIndexChanged
         ' The program is the family's first voice plus the selected index.
-        UIset.MChannel = UIset.iYueQi(UIset.iYueQiNum) + ComboBox3.SelectedIndex
-        ForMusic.midiOutShortMsg(ForMusic.hmo, (UIset.MChannel * &H100) + &HC0)
+        UIset.MProgram = UIset.iYueQi(UIset.iYueQiNum) + ComboBox3.SelectedIndex
+        ForMusic.midiOutShortMsg(ForMusic.hmo, (UIset.MProgram * &H100) + &HC0)
         Label1.Focus()
     End Sub
 End Class

@@ -42,7 +42,7 @@ Module UIset
 
 
     Public iYinSeNum, iYueQiNum As Integer
-    Public MChannel As Integer
+    Public MProgram As Integer
 
     ''' <summary>
     ''' Recolours the controls named name+num1 through name+(num1+num2-1). A num2 of zero or less
@@ -128,10 +128,10 @@ Module UIset
         Form1.ComboBox3.Text = Form1.ComboBox3.Items(0).ToString
         Form1.ComboBox3.DropDownStyle = ComboBoxStyle.DropDownList
 
-        MChannel = iYueQi(iYueQiNum)
-        ' Program change (&HC0) on channel 0 with MChannel as the program number. For example,
+        MProgram = iYueQi(iYueQiNum)
+        ' Program change (&HC0) on channel 0 with MProgram as the program number. For example,
         ' program 16 sends 16*256 + &HC0 = 4288.
-        midiOutShortMsg(hmo, MChannel * 256 + &HC0)
+        midiOutShortMsg(hmo, MProgram * 256 + &HC0)
         Form1.Label1.Focus()
     End Sub
 
@@ -140,8 +140,8 @@ Module UIset
         ' entries, D9 never passes this check.
         If Form1.ComboBox3.Items.Count >= num Then
             Form1.ComboBox3.SelectedIndex = num - 1
-            MChannel = iYueQi(iYueQiNum) + num - 1
-            midiOutShortMsg(hmo, MChannel * 256 + &HC0)
+            MProgram = iYueQi(iYueQiNum) + num - 1
+            midiOutShortMsg(hmo, MProgram * 256 + &HC0)
             Form1.Label1.Focus()
         End If
     End Sub
