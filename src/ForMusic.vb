@@ -39,16 +39,13 @@ Module ForMusic
         Return Caps
     End Function
     Public Sub Note_On(ByVal Note As Byte, ByVal Volume As Byte, ByVal KeyMe1 As Integer)
-        Dim MyInt As Integer
-        ' A short message packs the status in the low byte, the note above it, and the velocity
-        ' above that. For example, note 60 at volume 100 gives 100*65536 + 60*256 + &H90 =
-        ' 6569104.
-        MyInt = Volume * 65536 + Note * 256 + &H90
-
         ' A note-off for the previously held key goes out before the new note-on, both on channel
         ' 0; its result is not checked.
         midiOutShortMsg(hmo, 127 * 65536 + KeyMe1 * 256 + &H80)
-        RetVal = midiOutShortMsg(hmo, MyInt)
+        ' A short message packs the status in the low byte, the note above it, and the velocity
+        ' above that. For example, note 60 at volume 100 gives 100*65536 + 60*256 + &H90 =
+        ' 6569104.
+        RetVal = midiOutShortMsg(hmo, Volume * 65536 + Note * 256 + &H90)
         If RetVal <> 0 Then MsgBox("发音失败 " & RetVal.ToString)
     End Sub
     Public Sub MidiClose()

@@ -378,7 +378,6 @@ Public Class Form1
     Public pdBeep As Boolean
     Public BeepNote As Integer
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim retval As ForMusic.MIDIOUTCAPS
         stime = 0
         UIset.iYueQiNum = 0
         ' iYueQi holds the first voice index of each family, so a family's count is the next start
@@ -428,7 +427,7 @@ Public Class Form1
         ' MIDI program change on channel 0. MProgram is sent as the program byte and must stay
         ' within 0 to 127.
         ForMusic.midiOutShortMsg(ForMusic.hmo, (UIset.MProgram * &H100) + &HC0)
-        retval = ForMusic.MidiOpen(0)
+        ForMusic.MidiOpen(0)
 
     End Sub
 

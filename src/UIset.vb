@@ -50,7 +50,7 @@ Module UIset
     ''' </summary>
     Public Sub setColor(ByVal name As String, ByVal num1 As Integer, ByVal num2 As Integer, ByVal color As System.Drawing.Color)
         For i As Integer = num1 To num1 + num2 - 1
-            Form1.Controls(name.ToString + i.ToString).ForeColor = color
+            Form1.Controls(name + i.ToString).ForeColor = color
         Next
     End Sub
 
